@@ -61,7 +61,7 @@ Partial Class Leiste
         Me.playtime.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.playtime.AutoSize = True
+        Me.playtime.AutoSize = False
         Me.playtime.Font = New System.Drawing.Font("Segoe Script", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.playtime.ForeColor = System.Drawing.Color.White
         Me.playtime.Location = New System.Drawing.Point(303, 38)
@@ -76,7 +76,7 @@ Partial Class Leiste
         Me.playing.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.playing.AutoSize = True
+        Me.playing.AutoSize = False
         Me.playing.Font = New System.Drawing.Font("Segoe Script", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.playing.ForeColor = System.Drawing.Color.White
         Me.playing.Location = New System.Drawing.Point(340, 18)
