@@ -49,11 +49,7 @@ Public Class Form1
     Public Sub SaveListViewItems(ByVal lv As ListView, ByVal fileName As String)
         Using writer As New IO.StreamWriter(fileName)
             For Each item As ListViewItem In lv.Items
-                Dim texts As New List(Of String)
-                For Each subItem As ListViewItem.ListViewSubItem In item.SubItems
-                    texts.Add(subItem.Text)
-                Next
-                writer.WriteLine(String.Join(vbTab, texts))
+                writer.WriteLine(String.Join(vbTab, From s As ListViewItem.ListViewSubItem In item.SubItems Select s.Text))
             Next
         End Using
     End Sub
