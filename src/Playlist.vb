@@ -44,6 +44,22 @@ Public Class Playlist
         End If
     End Sub
 
+    ' The buttons that were disabled while Radio was playing work again once it has stopped.
+    Private Sub Radio_PlayStateChange(ByVal sender As System.Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent)
+        If e.newState <> WMPLib.WMPPlayState.wmppsPlaying Then
+            Button1.Enabled = True
+            Button2.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Playlist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        AddHandler Form1.Radio.PlayStateChange, AddressOf Radio_PlayStateChange
+    End Sub
+
+    Private Sub Playlist_FormClosed(ByVal sender As System.Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler Form1.Radio.PlayStateChange, AddressOf Radio_PlayStateChange
+    End Sub
+
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Close()
     End Sub

@@ -1,6 +1,6 @@
 ' Stand-in for the Windows Media Player control, which these machines lack. It plays no sound:
 ' setting URL starts a clock; a PCM .wav file's header gives the duration, any other file plays
-' with an unknown length (0) until it is stopped.
+' with an unknown length (0) until it is stopped. PlayStateChange tells when it starts and stops.
 Namespace Global.WMPLib
     Public Enum WMPPlayState
         wmppsUndefined = 0
@@ -71,7 +71,7 @@ Namespace Global.WMPLib
         End Property
 
         Public Sub [stop]()
-            player.clock.Reset()
+            player.StopClock()
         End Sub
     End Class
 End Namespace
@@ -100,17 +100,33 @@ Namespace Global.AxWMPLib
                 mediaUrl = value
                 _currentMedia = New WMPLib.WMPMedia(value)
                 clock.Restart()
+                RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(WMPLib.WMPPlayState.wmppsPlaying))
             End Set
         End Property
+
+        Public Event PlayStateChange(ByVal sender As Object, ByVal e As _WMPOCXEvents_PlayStateChangeEvent)
+
+        Friend Sub StopClock()
+            clock.Reset()
+            RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(WMPLib.WMPPlayState.wmppsStopped))
+        End Sub
 
         Public ReadOnly Property playState As WMPLib.WMPPlayState
             Get
                 If clock.IsRunning AndAlso currentMedia.duration > 0 AndAlso
-                        clock.Elapsed.TotalSeconds >= currentMedia.duration Then clock.Reset()
+                        clock.Elapsed.TotalSeconds >= currentMedia.duration Then StopClock()
                 If clock.IsRunning Then Return WMPLib.WMPPlayState.wmppsPlaying
                 If currentMedia Is Nothing Then Return WMPLib.WMPPlayState.wmppsUndefined
                 Return WMPLib.WMPPlayState.wmppsStopped
             End Get
         End Property
+    End Class
+
+    Public Class _WMPOCXEvents_PlayStateChangeEvent
+        Public ReadOnly newState As Integer
+
+        Public Sub New(ByVal newState As Integer)
+            Me.newState = newState
+        End Sub
     End Class
 End Namespace

@@ -136,6 +136,11 @@ Public Class FormTests
         Assert.Equal("Bitte beende vorher die Wiedergabe!", main.ErrorProvider1.GetError(dialog.Button1))
         Assert.Equal("Bitte beende vorher die Wiedergabe!", main.ErrorProvider1.GetError(dialog.Button2))
 
+        main.Button3.PerformClick()
+        Assert.True(dialog.Button2.Enabled)
+        dialog.Button1.PerformClick()
+        Assert.Equal("Sry, Nichts zum Speichern Vorhanden...", main.ErrorProvider1.GetError(dialog.Button1))
+
         dialog.Button3.PerformClick()
         Assert.False(dialog.Visible)
     End Sub
