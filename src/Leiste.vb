@@ -2,9 +2,7 @@ Public Class Leiste
 
     Private Sub Leiste_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TopMost = True
-        Dim str As String
-        str = My.Computer.Screen.WorkingArea.Width
-        Me.Width = CInt(str)
+        Me.Width = My.Computer.Screen.WorkingArea.Width
         Me.Location = New Point(0, 0)
 
         Timer1.Enabled = True
@@ -16,9 +14,8 @@ Public Class Leiste
     ''' lag by up to a second.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim str As String
-        str = My.Computer.Screen.WorkingArea.Width
-        Me.Width = CInt(str)
+        Dim screenWidth As Integer = My.Computer.Screen.WorkingArea.Width
+        Me.Width = screenWidth
 
         playing.AutoSize = False
         playing.TextAlign = ContentAlignment.MiddleCenter
@@ -36,6 +33,6 @@ Public Class Leiste
         ' Maximum is set first, because a Value above the old Maximum would throw.
         ProgressBar1.Maximum = Form1.ProgressBar1.Maximum
         ProgressBar1.Value = Form1.ProgressBar1.Value
-        ProgressBar1.Width = CInt(str)
+        ProgressBar1.Width = screenWidth
     End Sub
 End Class
