@@ -1,4 +1,4 @@
-' The jobs, through the default instances that Form1, Leiste and Playlist use in the program.
+' What the player does, tested through the default instances that Form1, Leiste and Playlist use in the program.
 Public Class FormTests
     Implements IDisposable
 
